@@ -59,6 +59,13 @@ Public Class Form1
         ' gives 2750.
         Revenus = CDbl(TextBox_Salaires.Text) + CDbl(TextBox_Fonciers.Text) * TrackBar1.Value / 100
 
+        ' With no income the ratio has no value: the income boxes are refused as a non-number is.
+        If Revenus = 0 Then
+            TextBox_Salaires.BackColor = Color.LightCoral
+            TextBox_Fonciers.BackColor = Color.LightCoral
+            Exit Sub
+        End If
+
         TxEndet = Dette / Revenus * 100
 
         Label_TxEndetBis.Text = TxEndet & "%"

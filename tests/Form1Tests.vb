@@ -55,6 +55,12 @@ Public Class Form1Tests
         Assert.Equal(Color.LightCoral, Ctl("TextBox_Salaires").BackColor)
         Assert.Equal(Color.White, Ctl("TextBox_Loyer").BackColor)
         Assert.Equal("%", Ctl("Label_TxEndetBis").Text)
+
+        ' No income at all: the income boxes are refused and no ratio is shown.
+        Calculer("", "0", "800", "0", "0", "0")
+        Assert.Equal(Color.LightCoral, Ctl("TextBox_Salaires").BackColor)
+        Assert.Equal(Color.LightCoral, Ctl("TextBox_Fonciers").BackColor)
+        Assert.Equal("%", Ctl("Label_TxEndetBis").Text)
     End Sub
 
     <Fact>
